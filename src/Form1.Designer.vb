@@ -17,6 +17,145 @@ Partial Class Form1
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    'NOTE: The following procedure is required by the Windows Form Designer
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.TabControl1 = New System.Windows.Forms.TabControl()
+        Me.TabPage1 = New System.Windows.Forms.TabPage()
+        Me.dgvSite = New System.Windows.Forms.DataGridView()
+        Me.DataGridViewCheckBoxColumn1 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.TabPage2 = New System.Windows.Forms.TabPage()
+        Me.dgvIPList = New System.Windows.Forms.DataGridView()
+        Me.Column1 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
+        Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.btnRefresh = New System.Windows.Forms.Button()
+        Me.TabPage3 = New System.Windows.Forms.TabPage()
+        Me.lnkRegister = New System.Windows.Forms.LinkLabel()
+        Me.lnkHomePage = New System.Windows.Forms.LinkLabel()
+        Me.TabPage6 = New System.Windows.Forms.TabPage()
+        Me.lbLogs = New System.Windows.Forms.ListBox()
+        Me.Timer2 = New System.Timers.Timer()
+        Me.TabControl1.SuspendLayout()
+        Me.TabPage1.SuspendLayout()
+        CType(Me.dgvSite, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPage2.SuspendLayout()
+        CType(Me.dgvIPList, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPage3.SuspendLayout()
+        Me.TabPage6.SuspendLayout()
+        CType(Me.Timer2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'TabControl1
+        '
+        Me.TabControl1.Controls.Add(Me.TabPage1)
+        Me.TabControl1.Controls.Add(Me.TabPage2)
+        Me.TabControl1.Controls.Add(Me.TabPage3)
+        Me.TabControl1.Controls.Add(Me.TabPage6)
+        Me.TabControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        '
+        'TabPage1
+        '
+        Me.TabPage1.Controls.Add(Me.dgvSite)
+        Me.TabPage1.Text = "Sites"
+        '
+        'dgvSite
+        '
+        Me.dgvSite.AllowUserToAddRows = False
+        Me.dgvSite.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewCheckBoxColumn1, Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2})
+        Me.dgvSite.Dock = System.Windows.Forms.DockStyle.Fill
+        '
+        'DataGridViewCheckBoxColumn1
+        '
+        Me.DataGridViewCheckBoxColumn1.HeaderText = "Enabled"
+        '
+        'DataGridViewTextBoxColumn1
+        '
+        Me.DataGridViewTextBoxColumn1.HeaderText = "Site"
+        '
+        'DataGridViewTextBoxColumn2
+        '
+        Me.DataGridViewTextBoxColumn2.HeaderText = "Path"
+        '
+        'TabPage2
+        '
+        Me.TabPage2.Controls.Add(Me.dgvIPList)
+        Me.TabPage2.Controls.Add(Me.btnRefresh)
+        Me.TabPage2.Text = "Locked IPs"
+        '
+        'dgvIPList
+        '
+        Me.dgvIPList.AllowUserToAddRows = False
+        Me.dgvIPList.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2, Me.Column3})
+        Me.dgvIPList.Dock = System.Windows.Forms.DockStyle.Fill
+        '
+        'Column1
+        '
+        Me.Column1.HeaderText = "Locked"
+        '
+        'Column2
+        '
+        Me.Column2.HeaderText = "IP"
+        '
+        'Column3
+        '
+        Me.Column3.HeaderText = "Lock time"
+        '
+        'btnRefresh
+        '
+        Me.btnRefresh.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.btnRefresh.Text = "Refresh"
+        '
+        'TabPage3
+        '
+        Me.TabPage3.Controls.Add(Me.lnkHomePage)
+        Me.TabPage3.Controls.Add(Me.lnkRegister)
+        Me.TabPage3.Text = "About"
+        '
+        'lnkRegister
+        '
+        Me.lnkRegister.Dock = System.Windows.Forms.DockStyle.Top
+        Me.lnkRegister.Text = "Register"
+        '
+        'lnkHomePage
+        '
+        Me.lnkHomePage.Dock = System.Windows.Forms.DockStyle.Top
+        Me.lnkHomePage.Text = "Home page"
+        '
+        'TabPage6
+        '
+        Me.TabPage6.Controls.Add(Me.lbLogs)
+        Me.TabPage6.Text = "Log"
+        '
+        'lbLogs
+        '
+        Me.lbLogs.Dock = System.Windows.Forms.DockStyle.Fill
+        '
+        'Timer2
+        '
+        Me.Timer2.Enabled = True
+        Me.Timer2.Interval = 1000.0R
+        Me.Timer2.SynchronizingObject = Me
+        '
+        'Form1
+        '
+        Me.ClientSize = New System.Drawing.Size(484, 361)
+        Me.Controls.Add(Me.TabControl1)
+        Me.Text = "Manager"
+        Me.TabControl1.ResumeLayout(False)
+        Me.TabPage1.ResumeLayout(False)
+        CType(Me.dgvSite, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TabPage2.ResumeLayout(False)
+        CType(Me.dgvIPList, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TabPage3.ResumeLayout(False)
+        Me.TabPage6.ResumeLayout(False)
+        CType(Me.Timer2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
